@@ -634,7 +634,7 @@ Public Class Pruvodce
                 picPozor4.Visible = False
                 picPozor5.Visible = False
                 picPozor6.Visible = False
-                Dim sb As String = "c:\MIBEVEL\EVQ\Data\Prvky\"
+                Dim sb As String = Application.StartupPath & "\Data\Prvky\"
                 OpenFileDialog.DefaultExt = ""
                 OpenFileDialog.AddExtension = True
                 OpenFileDialog.Filter = "Jisticí prvky|"
@@ -800,7 +800,7 @@ Public Class Pruvodce
             If Mid(lblPrvek.Text, Len(lblPrvek.Text) - 4, 1) = " " Then lenjk = 5
             If Mid(lblPrvek.Text, Len(lblPrvek.Text) - 3, 1) = " " Then lenjk = 4
             If Mid(lblPrvek.Text, Len(lblPrvek.Text) - 2, 1) = " " Then lenjk = 3
-            jkscr = Mid(lblPrvek.Text, Len(lblPrvek.Text) - lenjk, lenjk - 1)
+            jkscr = Mid(lblPrvek.Text, Len(lblPrvek.Text) - lenjk + 2, lenjk - 3)
             ' picPozor3 means the chosen device is above the general one, picPozor4 that it is
             ' below the load current. picPozor5 means Zs max for the chosen time is below the
             ' computed Zs, picPozor6 that the set Ir is below the load current.

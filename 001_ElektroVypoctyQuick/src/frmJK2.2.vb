@@ -261,11 +261,11 @@ Partial Public Class frmJK2
         End If
     End Sub
     ''' <summary>
-    ''' Opens the laying-method PDF at a fixed path in the default viewer.
+    ''' Opens the laying-method PDF from the program's Data folder in the default viewer.
     ''' </summary>
     Private Sub imgUloz_Click(sender As System.Object, e As System.EventArgs) Handles imgUloz.Click
         Dim cesta As String
-        cesta = "c:\MIBEVEL\EVQ\Data\JK\ulozeni.pdf"
+        cesta = Application.StartupPath & "\Data\JK\ulozeni.pdf"
         Process.Start(cesta)
     End Sub
     Private Sub imgIz_Click(sender As System.Object, e As System.EventArgs) Handles imgIz.Click
