@@ -18,13 +18,17 @@ Module Pomocnik
     End Sub
 
     Sub Odpovez(akce As Action(Of Form))
-        Dim predtim As New List(Of Form)(Application.OpenForms.Cast(Of Form))
+        Dim predtim As New List(Of Form)(Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible))
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms
                                    If Not predtim.Contains(f) AndAlso f.Visible Then
                                        t.Stop()
-                                       akce(f)
+                                       Try
+                                           akce(f)
+                                       Finally
+                                           If f.Visible Then f.Close() 'a failed answer must not leave the test waiting
+                                       End Try
                                        Exit For
                                    End If
                                Next
