@@ -1,5 +1,3 @@
-Imports ElektroVypoctyQuick
-
 Public Class NavrhJimaceTests
 
     Private Function Okno() As NavrhJimace

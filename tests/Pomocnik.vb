@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -9,7 +7,7 @@ Imports System.Reflection
 Module Pomocnik
 
     Sub Vyvolej(cil As Object, metoda As String, args As EventArgs)
-        cil.GetType().GetMethod(metoda, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(cil, {args})
+        cil.GetType().GetMethod(metoda, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(cil, {args})
     End Sub
 
     Sub Pis(box As Control, text As String)

@@ -1,5 +1,3 @@
-Imports ElektroVypoctyQuick
-
 Public Class PruvodceTests
 
     ' Steps 1 to 3 as a user takes them: 7,5 kW at cos φ 0,85, then frmJK2 with Cu 2,5 mm2 and an

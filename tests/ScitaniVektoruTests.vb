@@ -1,5 +1,3 @@
-Imports ScitaniVektoru
-
 Public Class ScitaniVektoruTests
 
     Private Function Okno() As Form1

@@ -1,5 +1,3 @@
-Imports ElektroVypoctyQuick
-
 Public Class UzemneniTSTests
 
     <Fact>

@@ -1,5 +1,3 @@
-Imports ElektroVypoctyQuick
-
 Public Class UzemneniTests
 
     Private Function Okno() As Uzemneni

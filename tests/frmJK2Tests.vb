@@ -1,5 +1,3 @@
-Imports ElektroVypoctyQuick
-
 Public Class frmJK2Tests
 
     Private Function Okno() As frmJK2
