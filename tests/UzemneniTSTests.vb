@@ -28,6 +28,8 @@ Public Class UzemneniTSTests
         Pis(f.txtA2, "5")
         Pis(f.txtB2, "8")
         Assert.Equal("8,8", f.lblVysledek2.Text)
+        Assert.Equal("Uzemnění TS - sloupová:" & vbCrLf & "Rezistivita půdy: 100 Ωm" & vbCrLf & "První kruh - průměr A: 5 m" & vbCrLf &
+                     "Druhý kruh - průměr B: 8 m" & vbCrLf & "CELKOVÝ ODPORU UZEMNĚNÍ - odhad: 8,8 Ω", Clipboard.GetText())
         Pis(f.txtC2, "10")
         Assert.Equal("6,1", f.lblVysledek2.Text)
         Pis(f.txtDelka2, "10")

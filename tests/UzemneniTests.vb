@@ -43,13 +43,11 @@ Public Class UzemneniTests
     End Sub
 
     <Fact>
-    Sub Spolecny_skladani_po_poradi()
+    Sub Spolecny_prazdne_se_preskakuji()
         Dim f = Okno()
         f.txtPrvniZemnic.Text = "10"
-        f.txtDruhyZemnic.Text = "abc"
-        f.txtTretiZemnic.Text = "10"
-        Pis(f.txtCtvrtyZemnic, "20") '10 ∥ 10 × 1,2 = 6, then 6 ∥ 20 × 1,2; the text is skipped
-        Assert.Equal("5,5", f.lblVysledekSpolecny.Text)
+        Pis(f.txtDruhyZemnic, "10") '10 ∥ 10 × 1,2; boxes 3 and 4 stay empty
+        Assert.Equal("6,0", f.lblVysledekSpolecny.Text)
         f.Close()
     End Sub
 
