@@ -52,6 +52,10 @@ Public Class NavrhJimaceTests
         f.txtSklon.Text = "30"
         f.cmdVypoctiTecnu.PerformClick()
         Assert.Equal("9,9", f.lblL.Text) 'class I: x = 6,2 × 2 for L = 4,33, less rp = 2,5
+        f.txtH.Text = "14,2"
+        f.txtSklon.Text = "0"
+        f.cmdVypoctiTecnu.PerformClick()
+        Assert.Equal("18,8", f.lblL.Text) 'L = 14,2 is below 7,2 × 2, so x = 9,4 × 2
         f.Close()
     End Sub
 

@@ -59,26 +59,39 @@ Public Class PruvodceTests
         Dim data = IO.Path.Combine(Application.StartupPath, "Data")
         Dim novy = Not IO.Directory.Exists(data)
         If novy Then FileIO.FileSystem.CopyDirectory(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data"), data)
+        Dim prvky = IO.Path.Combine(data, "Prvky")
+        Dim vyber = Sub(jmeno As String)
+                        Odpovez(Sub(d)
+                                    Ovladace(d).OfType(Of ComboBox).First(Function(c) f.OpenFileDialog.FileName.EndsWith(c.Text)).Text = jmeno
+                                    Ovladace(d).OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+                                End Sub)
+                        f.picVyber.PerformClick()
+                    End Sub
         Try
             Clipboard.Clear()
-            Odpovez(Sub(d)
-                        Dim jmeno = Ovladace(d).OfType(Of ComboBox).First(Function(c) c.Text = f.OpenFileDialog.FileName)
-                        jmeno.Text = "Instalační jistič B 16 A"
-                        Ovladace(d).OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
-                    End Sub)
-            f.picVyber.PerformClick()
-        Finally
-            If novy Then IO.Directory.Delete(data, True)
-        End Try
+            vyber("Instalační jistič B 16 A")
+            Assert.Equal("Instalační jistič B 16 A", f.lblPrvek.Text)
+            Assert.Equal("2,300", f.lblZs1.Text) '230 V / 80 A × 0,8
+            Assert.True(f.picHOTOVO.Visible)
+            Dim souhrn = Clipboard.GetText()
+            Assert.StartsWith("Připojení motoru 3 x 400 V", souhrn)
+            Assert.Contains("Jisticí prvek konkrétně: Instalační jistič B 16 A", souhrn)
+            Assert.Contains("Konkrétně: 1 x CYKY 4 x 2,5     délka: 30 m", souhrn)
+            Assert.Contains("Zs: 0,736 Ω", souhrn)
 
-        Assert.Equal("Instalační jistič B 16 A", f.lblPrvek.Text)
-        Assert.Equal("2,300", f.lblZs1.Text) '230 V / 80 A × 0,8
-        Assert.True(f.picHOTOVO.Visible)
-        Dim souhrn = Clipboard.GetText()
-        Assert.StartsWith("Připojení motoru 3 x 400 V", souhrn)
-        Assert.Contains("Jisticí prvek konkrétně: Instalační jistič B 16 A", souhrn)
-        Assert.Contains("Konkrétně: 1 x CYKY 4 x 2,5     délka: 30 m", souhrn)
-        Assert.Contains("Zs: 0,736 Ω", souhrn)
+            ' A file that ends before its mode line still gives Zs max with the 0,8 factor; one
+            ' whose current is no number leaves Zs max empty and the cable's Zs as it was.
+            Dim pojistka = IO.File.ReadAllLines(IO.Path.Combine(prvky, "Pojistka gG 20 A"))
+            IO.File.WriteAllLines(IO.Path.Combine(prvky, "Bez rezimu 20 A"), pojistka.Take(12))
+            vyber("Bez rezimu 20 A")
+            Assert.Equal("1,533", f.lblZs1.Text) '230 V / 120 A × 0,8
+            IO.File.WriteAllLines(IO.Path.Combine(prvky, "Chybny 20 A"), pojistka.Take(4).Concat({"neuvedeno"}))
+            vyber("Chybny 20 A")
+            Assert.Equal("", f.lblZs1.Text)
+            Assert.Equal("0,736", f.lblZs.Text)
+        Finally
+            If novy Then IO.Directory.Delete(data, True) Else Array.ForEach({"Bez rezimu 20 A", "Chybny 20 A"}, Sub(n) IO.File.Delete(IO.Path.Combine(prvky, n)))
+        End Try
         f.Close()
     End Sub
 

@@ -299,7 +299,7 @@ hlaseni:
         End If
 
         rp = Math.Sqrt(((txtH.Text - vyska_D) * (txtH.Text - vyska_D)) - (L * L))
-        If Not IsNumeric(rp) Then
+        If Single.IsNaN(rp) Then
             rp = 0
         End If
         If rp < 0 Then
@@ -362,7 +362,7 @@ hlaseni:
         If L >= 5.64 * b Then x = 9 * b
         If L >= 6.08 * b Then x = 9.2 * b
         If L >= 6.59 * b Then x = 9.4 * b
-        If L >= 7.02 * b Then x = 9.6 * b
+        If L >= 7.2 * b Then x = 9.6 * b
         If L >= 8.01 * b Then x = 9.8 * b
         If L >= 10 * b Then x = 10 * b
 

@@ -654,6 +654,7 @@ Public Class Pruvodce
                 ' the rating from the label's end.
                 Dim rrr As String = OpenFileDialog.FileName.Remove(0, Len(sb))
                 lblPrvek.Text = rrr.Replace("\", "_")
+                zhasni10()
 
                 'otevření
                 FileOpen(79, OpenFileDialog.FileName, OpenMode.Input)
@@ -767,12 +768,12 @@ Public Class Pruvodce
                 ' Channel 79 is released here as well when the read fails.
                 FileClose(79)
                 Try
-                    If cmbCas.Text = "0,2" Then lblZs1.Text = Format(230 / CSng(lblProud02.Text), "0.000")
-                    If cmbCas.Text = "0,4" Then lblZs1.Text = Format(230 / CSng(lblProud04.Text), "0.000")
-                    If cmbCas.Text = "0,8" Then lblZs1.Text = Format(230 / CSng(lblProud08.Text), "0.000")
-                    If cmbCas.Text = "5" Then lblZs1.Text = Format(230 / CSng(lblProud5.Text), "0.000")
+                    If cmbCas.Text = "0,2" Then lblZs1.Text = Format(230 / CSng(lblProud02.Text) * 0.8, "0.000")
+                    If cmbCas.Text = "0,4" Then lblZs1.Text = Format(230 / CSng(lblProud04.Text) * 0.8, "0.000")
+                    If cmbCas.Text = "0,8" Then lblZs1.Text = Format(230 / CSng(lblProud08.Text) * 0.8, "0.000")
+                    If cmbCas.Text = "5" Then lblZs1.Text = Format(230 / CSng(lblProud5.Text) * 0.8, "0.000")
                 Catch ex As Exception
-                    lblZs.Text = ""
+                    lblZs1.Text = ""
                 End Try
             End Try
             zhasni10()

@@ -58,10 +58,9 @@ Partial Public Class frmJK2
                     Case "222" '1F-AL-XLPE/EPR-kovový kanál
                         h = 10.9
                         FI1 = 0.605
-                    ' No exit follows this message. h and FI1 stay 0, so IZA becomes 0 and the
-                    ' label ends up showing 0.
                     Case Else
                         MsgBox("Došlo k neočekávané chybě.", MsgBoxStyle.Exclamation And MsgBoxStyle.Critical, "Chyba")
+                        Exit Sub
                 End Select
 
             Else '----------------------ŽLÁB APOD. A2-D
@@ -100,6 +99,7 @@ Partial Public Class frmJK2
                             FI1 = 0.592
                         Case Else
                             MsgBox("Došlo k neočekávané chybě.", MsgBoxStyle.Exclamation And MsgBoxStyle.Critical, "Chyba")
+                            Exit Sub
                     End Select
 
                 Else '------------------pro PR nad 0,95x pr, kde pr = 12.5mm------------
@@ -133,6 +133,7 @@ Partial Public Class frmJK2
                             FI1 = 0.605
                         Case Else
                             MsgBox("Došlo k neočekávané chybě.", MsgBoxStyle.Exclamation And MsgBoxStyle.Critical, "Chyba")
+                            Exit Sub
                     End Select
 
                 End If
@@ -246,6 +247,7 @@ Partial Public Class frmJK2
                         FI1 = 0.63
                     Case Else
                         MsgBox("Došlo k neočekávané chybě.", MsgBoxStyle.Exclamation And MsgBoxStyle.Critical, "Chyba")
+                        Exit Sub
                 End Select
 
             Else '------------------------------------------------------------Uloz B2
@@ -278,6 +280,7 @@ Partial Public Class frmJK2
                         FI1 = 0.605
                     Case Else
                         MsgBox("Došlo k neočekávané chybě.", MsgBoxStyle.Exclamation And MsgBoxStyle.Critical, "Chyba")
+                        Exit Sub
                 End Select
 
             End If
@@ -381,6 +384,7 @@ Partial Public Class frmJK2
                         FI1 = 0.625
                     Case Else
                         MsgBox("Došlo k neočekávané chybě.", MsgBoxStyle.Exclamation And MsgBoxStyle.Critical, "Chyba")
+                        Exit Sub
                 End Select
 
             Else
@@ -413,6 +417,7 @@ Partial Public Class frmJK2
                         FI1 = 0.639
                     Case Else
                         MsgBox("Došlo k neočekávané chybě.", MsgBoxStyle.Exclamation And MsgBoxStyle.Critical, "Chyba")
+                        Exit Sub
                 End Select
 
             End If
@@ -523,10 +528,9 @@ Partial Public Class frmJK2
                 Case "222" '1F-AL-XLPE/EPR-kovový kanál
                     h = 13.3
                     FI1 = 0.551
-                ' As in the other methods, execution continues with h = 0 and the result shown is
-                ' 0.
                 Case Else
                     MsgBox("Došlo k neočekávané chybě.", MsgBoxStyle.Exclamation And MsgBoxStyle.Critical, "Chyba")
+                    Exit Sub
             End Select
 
             'přepočet na A pro poloměr vodiče

@@ -220,9 +220,7 @@ Partial Public Class frmJK2
                 Case "1329" : aaHodnota = 140
                 Case "13210" : aaHodnota = 171
                 Case "13211" : aaHodnota = 207
-                ' Execution continues after this message with aaHodnota still 0, so the result
-                ' shown is 0.
-                Case Else : MsgBox("Došlo k neočekávané chybě.", MsgBoxStyle.Critical Or MsgBoxStyle.OkOnly, "Chyba")
+                Case Else : MsgBox("Došlo k neočekávané chybě.", MsgBoxStyle.Critical Or MsgBoxStyle.OkOnly, "Chyba") : Exit Sub
             End Select
             ' Both JKJK calls return their result through pubccc. The grouping factor must be
             ' copied out before TeploVzduch is called.

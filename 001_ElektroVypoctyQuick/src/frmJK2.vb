@@ -2,7 +2,7 @@ Partial Public Class frmJK2
     Inherits System.Windows.Forms.Form
 
     Private Sub mnuUloz_Click(sender As System.Object, e As System.EventArgs)
-        Dim fileName As String = "c:\MIBEVEL\EVQ\Data\JK\ulozeni.pdf"
+        Dim fileName As String = Application.StartupPath & "\Data\JK\ulozeni.pdf"
         ' Process.Start hands the path to the Windows shell, which opens it in whatever program is
         ' associated with .pdf. Nothing here catches a missing file or a missing association, so
         ' either one raises an exception out of this click handler.
