@@ -74,6 +74,4 @@ Partial Class frmJK2
     Friend WithEvents cmdgG As System.Windows.Forms.Button
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Bar As System.Windows.Forms.ProgressBar
-
-    Private ctrl As System.Windows.Forms.Control
 End Class

@@ -25,18 +25,14 @@ Partial Public Class frmJK2
             lblIn.Visible = False
             lblIn.Text = "" : lblPIn.Visible = False : lblPIn.Text = ""
 
-            Dim SouborCheck As Boolean
             ' Yes selects PJPKE27332 and No selects PJPKE2733ZP2. The dialog offers no third
             ' choice.
-            SouborCheck = MsgBoxResult.Yes = MsgBox("Normální - odpovězte ANO" & vbCrLf & "Zpožděná - odpovězte NE", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Dotaz")
-
-            If SouborCheck = True Then Call PJPKE27332() Else Call PJPKE2733ZP2()
+            If MsgBox("Normální - odpovězte ANO" & vbCrLf & "Zpožděná - odpovězte NE", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Dotaz") = MsgBoxResult.Yes Then Call PJPKE27332() Else Call PJPKE2733ZP2()
 
             ' 1 * lblIz.Text converts the label text to a number. Empty or non-numeric text
             ' throws, and the Catch below reports it. At Iz of 17 A or less, the type factor is
             ' cut to 90 %. This must follow the factor call so that it scales the value just set.
-            SouborCheck = 1 * lblIz.Text <= 17
-            If SouborCheck = True Then pubPJPKE2733 = pubPJPKE2733 * 0.9
+            If 1 * lblIz.Text <= 17 Then pubPJPKE2733 = pubPJPKE2733 * 0.9
 
             ' The temperature correction is added to the type factor, not multiplied into it. For
             ' example, factor plus correction of 0.85 with Iz = 20 gives 17.0 A.
@@ -45,8 +41,7 @@ Partial Public Class frmJK2
             PJPIn = (pubPJPKE2733 + pubPJPTeplo) * (1 * lblIz.Text)
             ' The result may never exceed the cable current. A sum of 1.05 with Iz = 20 would give
             ' 21, which is capped back to 20.
-            SouborCheck = PJPIn > 1 * lblIz.Text
-            If SouborCheck = True Then PJPIn = lblIz.Text
+            If PJPIn > 1 * lblIz.Text Then PJPIn = lblIz.Text
             ' Rounds to one decimal for display, so 16.96 becomes 17.0.
             PJPIn = Format(Val(PJPIn), "0.0")
             lblPIn.Text = "(" & PJPIn & " A)"
@@ -96,14 +91,11 @@ Partial Public Class frmJK2
 
             Call PJPKgF12()
             Call PJPTeplo2()
-            Dim SouborCheck As Boolean
-            SouborCheck = 1 * lblIz.Text <= 17
             ' The same low-current reduction as for E27/E33, but at 91 % and only for Iz up to 17
             ' A. It scales only the type factor, before the temperature term is added.
-            If SouborCheck = True Then pubPJPKgF1 = pubPJPKgF1 * 0.91
+            If 1 * lblIz.Text <= 17 Then pubPJPKgF1 = pubPJPKgF1 * 0.91
             PJPIn = (pubPJPKgF1 + pubPJPTeplo) * (1 * lblIz.Text)
-            SouborCheck = PJPIn > 1 * lblIz.Text
-            If SouborCheck = True Then PJPIn = lblIz.Text
+            If PJPIn > 1 * lblIz.Text Then PJPIn = lblIz.Text
             PJPIn = Format(Val(PJPIn), "0.0")
             lblPIn.Text = "(" & PJPIn & " A)"
             pubaaa = PJPIn
@@ -125,18 +117,14 @@ Partial Public Class frmJK2
 
             Call PJPKgG2()
 
-            Dim SouborCheck As Boolean
-            SouborCheck = 1 * lblIz.Text <= 18
             ' For gG the threshold is 18 A and the factor becomes 93 %.
-            If SouborCheck = True Then pubPJPKgG = pubPJPKgG * 0.93
+            If 1 * lblIz.Text <= 18 Then pubPJPKgG = pubPJPKgG * 0.93
 
             ' The "G" item in cmbIz switches to PJPTeploG2. The handlers for E27/E33, gF, gF1 and
             ' IJIT always use PJPTeplo2.
-            SouborCheck = cmbIz.Text = "G"
-            If SouborCheck = True Then Call PJPTeploG2() Else Call PJPTeplo2()
+            If cmbIz.Text = "G" Then Call PJPTeploG2() Else Call PJPTeplo2()
             PJPIn = (pubPJPKgG + pubPJPTeplo) * (1 * lblIz.Text)
-            SouborCheck = PJPIn > 1 * lblIz.Text
-            If SouborCheck = True Then PJPIn = lblIz.Text
+            If PJPIn > 1 * lblIz.Text Then PJPIn = lblIz.Text
             PJPIn = Format(Val(PJPIn), "0.0")
             lblPIn.Text = "(" & PJPIn & " A)"
             pubaaa = PJPIn
@@ -149,7 +137,6 @@ Partial Public Class frmJK2
     End Sub
 
     Private Sub cmdIJIT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIJIT.Click
-        Dim soucinitel As Integer
         Try
             barvatlacitek()
             cmdIJIT.BackColor = Drawing.Color.Yellow
@@ -158,7 +145,6 @@ Partial Public Class frmJK2
             lblIn.Text = "" : lblPIn.Visible = False : lblPIn.Text = ""
 
             Call PJPKIJIT2()
-            soucinitel = 1
             Call PJPTeplo2()
             PJPIn = (pubPJPKIJIT + pubPJPTeplo) * (1 * lblIz.Text)
             If PJPIn > 1 * lblIz.Text Then PJPIn = lblIz.Text
@@ -182,12 +168,9 @@ Partial Public Class frmJK2
             lblIn.Text = "" : lblPIn.Visible = False : lblPIn.Text = ""
 
             Call PJPMS2()
-            Dim SouborCheck As Boolean
-            SouborCheck = cmbIz.Text = "G"
-            If SouborCheck = True Then Call PJPTeploG2() Else Call PJPTeplo2()
+            If cmbIz.Text = "G" Then Call PJPTeploG2() Else Call PJPTeplo2()
             PJPIn = (pubPJPMS + pubPJPTeplo) * (1 * lblIz.Text)
-            SouborCheck = PJPIn > 1 * lblIz.Text
-            If SouborCheck = True Then PJPIn = lblIz.Text
+            If PJPIn > 1 * lblIz.Text Then PJPIn = lblIz.Text
             PJPIn = Format(Val(PJPIn), "0.0")
             ' Here the value is shown as the setting Ir without rounding to a series. pubaaa and
             ' pubPJPInPoRade are left untouched.
@@ -207,12 +190,9 @@ Partial Public Class frmJK2
             lblIn.Text = "" : lblPIn.Visible = False : lblPIn.Text = ""
 
             Call PJPvykon2()
-            Dim SouborCheck As Boolean
-            SouborCheck = cmbIz.Text = "G"
-            If SouborCheck = True Then Call PJPTeploG2() Else Call PJPTeplo2()
+            If cmbIz.Text = "G" Then Call PJPTeploG2() Else Call PJPTeplo2()
             PJPIn = (pubPJPvykon + pubPJPTeplo) * (1 * lblIz.Text)
-            SouborCheck = PJPIn > 1 * lblIz.Text
-            If SouborCheck = True Then PJPIn = lblIz.Text
+            If PJPIn > 1 * lblIz.Text Then PJPIn = lblIz.Text
             PJPIn = Format(Val(PJPIn), "0.0")
             lblIn.Text = "Ir = " & PJPIn & " A"
             TimBar.Enabled = True

@@ -26,7 +26,7 @@ Partial Public Class frmJK2
             ' VB And/Or do not short-circuit, so CDbl(cmbTO.Text) is always evaluated, even for
             ' XLPE or EPR. A non-numeric temperature therefore jumps to the Catch before any
             ' button state changes.
-            If (cmbIz.Text = "G" And CDbl(cmbTO.Text) * 1 < 30) Or (cmbIz.Text = "XLPE" Or cmbIz.Text = "EPR") Then
+            If (cmbIz.Text = "G" And CDbl(cmbTO.Text) < 30) Or (cmbIz.Text = "XLPE" Or cmbIz.Text = "EPR") Then
 
                 cmdgG.Enabled = False
                 cmdgF1.Enabled = False
@@ -49,7 +49,7 @@ Partial Public Class frmJK2
             ' These corrections run before the lookup key is built, so the key already uses the
             ' corrected values. Index 11 is paired here with 95 mm2, so any index of 12 or more is
             ' reset to it.
-            If cmbIz.Text = "G" And CDbl(txtPR.Text) * 1 > 11.5 Then
+            If cmbIz.Text = "G" And CDbl(txtPR.Text) > 11.5 Then
                 MsgBox("Pro izolaci G lze zvolit průřez jen do 95 mm2.", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "Informace")
                 txtPR.Text = "11"
                 cmbPR.Text = "95"
@@ -224,27 +224,27 @@ Partial Public Class frmJK2
             End Select
             ' Both JKJK calls return their result through pubccc. The grouping factor must be
             ' copied out before TeploVzduch is called.
-            JKJK.pubAA = cmbUSP.Text
-            JKJK.pubBB = cmbPoč.Text
-            JKJK.Usporadani()
-            eSloupec = CSng(JKJK.pubccc)
+            pubAA = cmbUSP.Text
+            pubBB = cmbPoč.Text
+            Usporadani()
+            eSloupec = pubccc
             ' The temperature factor depends on the insulation code as well as the ambient
             ' temperature.
-            JKJK.pubaaa = txtIz.Text
-            JKJK.pubbbb = txtTO.Text
-            JKJK.TeploVzduch()
-            dSloupec = CSng(JKJK.pubccc)
+            pubaaa = txtIz.Text
+            pubbbb = txtTO.Text
+            TeploVzduch()
+            dSloupec = pubccc
             ' This is the combined correction. For example, 0.87 × 0.8 = 0.696.
             cSloupec = dSloupec * eSloupec
-            ' CInt rounds half to even, applied to a Single product. For example, 30 × 0.696 =
-            ' 20.88 gives 21, and 22.5 would give 22.
-            x = CInt(aaHodnota * cSloupec)
-            lblIz.Text = CStr(x)
+            ' Assigning the Single product to the Integer x rounds half to even. For example,
+            ' 30 × 0.696 = 20.88 gives 21, and 22.5 would give 22.
+            x = aaHodnota * cSloupec
+            lblIz.Text = x
             '------------------------------------------------------------------------------------------------
         Catch 'Ošetření před chybou (E2)
 
             ' Err.Number is filled in by the Catch even though no exception variable is declared.
-            MsgBox("Došlo k neočekávané chybě č. " & CStr(Err.Number), MsgBoxStyle.Critical Or MsgBoxStyle.OkOnly, "Chyba")
+            MsgBox("Došlo k neočekávané chybě č. " & Err.Number, MsgBoxStyle.Critical Or MsgBoxStyle.OkOnly, "Chyba")
 
         End Try
     End Sub

@@ -336,7 +336,7 @@ Partial Public Class frmJK2
     ''' These conditions must stay identical to the ones in Vypocti that show imgNamitka. Otherwise
     ''' the icon can appear without a matching message.
     ''' </summary>
-    Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles imgNamitka.Click
+    Private Sub imgNamitka_Click(sender As System.Object, e As System.EventArgs) Handles imgNamitka.Click
         If 1*txtPR.Text > 5.5 And cmbPZV.Text = "2" And cmbMat.Text = "měď" Then
             MsgBox("Průřez nad 10 mm2 mědi a jen dva zatížené vodiče." & vbNewLine &
                    "Výpočet nebude přesný.", MsgBoxStyle.Exclamation, "POZOR!")
