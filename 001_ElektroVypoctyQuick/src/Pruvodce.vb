@@ -310,8 +310,8 @@ Public Class Pruvodce
             ' Drops the first four and last two characters of pubJKin and parses the rest as the
             ' rating; a ten-character string yields characters 5 to 8. A zero or negative rating
             ' never warns, and a parse failure leaves picPozor1 as Krok3 reset it.
-            Dim temp As Single = Mid(pubJKin, 5, Len(pubJKin) - 6)
-            If temp < CSng(lblI.Text) And temp > 0 Then
+            Dim jkin As Single = Mid(pubJKin, 5, Len(pubJKin) - 6)
+            If jkin < CSng(lblI.Text) And jkin > 0 Then
                 picPozor1.Visible = True
             Else
                 picPozor1.Visible = False
@@ -343,14 +343,14 @@ Public Class Pruvodce
         Try
             ' lblKabel.Text is read from its fourth character on. cmbKabel.Text yields characters
             ' 10 to 12, e.g. "1,5" from "CYKY 4 x 1,5" or "240" from "CYKY 3 x 240 + 120".
-            Dim temp1 As String = Mid(lblKabel.Text, 4, Len(lblKabel.Text) - 3)
-            Dim temp2 As String = Mid(cmbKabel.Text, 10, 3)
-            Dim temp3 As String = Mid(lblKabel.Text, 1, 1)
-            Dim temp4 As String = Mid(cmbKabel.Text, 1, 1)
+            Dim prurezJK As String = Mid(lblKabel.Text, 4, Len(lblKabel.Text) - 3)
+            Dim prurezKabel As String = Mid(cmbKabel.Text, 10, 3)
+            Dim materialJK As String = Mid(lblKabel.Text, 1, 1)
+            Dim materialKabel As String = Mid(cmbKabel.Text, 1, 1)
             ' Warns when parallel count × chosen cross-section is below the required one, e.g. 2 ×
             ' 1,5 = 3 against 4, or when the first letters differ (CYKY against AYKY). A parse
             ' failure keeps the icon as it was.
-            If CSng(temp2) * CSng(cmbParal.Text) < CSng(temp1) Or temp3 <> temp4 Then
+            If CSng(prurezKabel) * CSng(cmbParal.Text) < CSng(prurezJK) Or materialJK <> materialKabel Then
                 picPozor2.Visible = True
             Else
                 picPozor2.Visible = False
@@ -391,24 +391,24 @@ Public Class Pruvodce
         If Len(pubJKin) < 4 Then Exit Sub
 
         Try
-            Dim mmmm As Integer
+            Dim platnyParal As Integer
             ' Both results are cleared before anything that can throw, so an unparsable length,
             ' Zs0 or current leaves them blank rather than stale.
             lblZs.Text = ""
             lblUbytek.Text = ""
             'kontrola hodnot
-            mmmm = 0
+            platnyParal = 0
             ' Anything other than the strings 1 to 8 is replaced by 1, so the divisions by
             ' cmbParal.Text below never get zero or text.
-            If cmbParal.Text = "1" Then mmmm = 1
-            If cmbParal.Text = "2" Then mmmm = 1
-            If cmbParal.Text = "3" Then mmmm = 1
-            If cmbParal.Text = "4" Then mmmm = 1
-            If cmbParal.Text = "5" Then mmmm = 1
-            If cmbParal.Text = "6" Then mmmm = 1
-            If cmbParal.Text = "7" Then mmmm = 1
-            If cmbParal.Text = "8" Then mmmm = 1
-            If mmmm = 0 Then cmbParal.Text = "1"
+            If cmbParal.Text = "1" Then platnyParal = 1
+            If cmbParal.Text = "2" Then platnyParal = 1
+            If cmbParal.Text = "3" Then platnyParal = 1
+            If cmbParal.Text = "4" Then platnyParal = 1
+            If cmbParal.Text = "5" Then platnyParal = 1
+            If cmbParal.Text = "6" Then platnyParal = 1
+            If cmbParal.Text = "7" Then platnyParal = 1
+            If cmbParal.Text = "8" Then platnyParal = 1
+            If platnyParal = 0 Then cmbParal.Text = "1"
 
             Dim pok As Double, vod As Double
             'pok = odpor kabelu z katalogu a vod = vodivost
@@ -584,14 +584,14 @@ Public Class Pruvodce
 
             ' The Zs just set is pok × length in km / parallel count + Zs0. With CYKY 4 x 1,5, 50
             ' m, one cable and Zs0 0,2 that is 29.75 × 0.05 + 0.2 = 1,688 Ω.
-            Dim tmp1 As Double = lblI.Text
-            Dim tmp2 As Double = 1.732 * txtM.Text * tmp1 / vod / cmbParal.Text
+            Dim proud As Double = lblI.Text
+            Dim ubytek As Double = 1.732 * txtM.Text * proud / vod / cmbParal.Text
             ' The drop in volts is √3 × length × current / (vod × parallel count), scaled by 1.14.
             ' Dividing by 4 below turns volts into percent of 400 V. For example, 50 m at 12,74 A
             ' on CYKY 4 x 1,5 gives 1103.3 / 84.08 = 13.12 V, × 1.14 = 14.96 V, / 4 = 3,7 %.
-            tmp2 = tmp2 * 1.14
+            ubytek = ubytek * 1.14
             'ubytek v %
-            lblUbytek.Text = Format(tmp2 / 4, "0.0")
+            lblUbytek.Text = Format(ubytek / 4, "0.0")
         Catch
         End Try
     End Sub
@@ -634,11 +634,11 @@ Public Class Pruvodce
                 picPozor4.Visible = False
                 picPozor5.Visible = False
                 picPozor6.Visible = False
-                Dim sb As String = Application.StartupPath & "\Data\Prvky\"
+                Dim slozka As String = Application.StartupPath & "\Data\Prvky\"
                 OpenFileDialog.DefaultExt = ""
                 OpenFileDialog.AddExtension = True
                 OpenFileDialog.Filter = "Jisticí prvky|"
-                OpenFileDialog.InitialDirectory = sb
+                OpenFileDialog.InitialDirectory = slozka
                 OpenFileDialog.Multiselect = False
                 OpenFileDialog.Title = "Vyberte jisticí prvek"
                 OpenFileDialog.ValidateNames = True
@@ -649,11 +649,11 @@ Public Class Pruvodce
                 ' A "." four characters from the end marks a three-letter extension, so only files
                 ' without one are accepted.
                 If Mid(OpenFileDialog.FileName, lenFn - 3, 1) = "." Then Exit Sub
-                ' The chosen path must start with sb, since exactly Len(sb) characters are cut
-                ' off. Subfolder separators become "_" in the label, and kontrola7 later parses
-                ' the rating from the label's end.
-                Dim rrr As String = OpenFileDialog.FileName.Remove(0, Len(sb))
-                lblPrvek.Text = rrr.Replace("\", "_")
+                ' The chosen path must start with slozka, since exactly Len(slozka) characters are
+                ' cut off. Subfolder separators become "_" in the label, and kontrola7 later
+                ' parses the rating from the label's end.
+                Dim nazevPrvku As String = OpenFileDialog.FileName.Remove(0, Len(slozka))
+                lblPrvek.Text = nazevPrvku.Replace("\", "_")
                 zhasni10()
 
                 'otevření
@@ -786,7 +786,7 @@ Public Class Pruvodce
     Private Sub kontrola7()
         Try
             Dim jkin As Single = Mid(pubJKin, 5, Len(pubJKin) - 6)
-            Dim jkscr As String = ""
+            Dim prvekIn As String = ""
             Dim lenjk As Integer = 0
             ' The checks run from the farthest position to the nearest, so the space closest to
             ' the end sets lenjk. lblPrvek.Text needs at least 10 characters, otherwise the first
@@ -801,19 +801,19 @@ Public Class Pruvodce
             If Mid(lblPrvek.Text, Len(lblPrvek.Text) - 4, 1) = " " Then lenjk = 5
             If Mid(lblPrvek.Text, Len(lblPrvek.Text) - 3, 1) = " " Then lenjk = 4
             If Mid(lblPrvek.Text, Len(lblPrvek.Text) - 2, 1) = " " Then lenjk = 3
-            jkscr = Mid(lblPrvek.Text, Len(lblPrvek.Text) - lenjk + 2, lenjk - 3)
+            prvekIn = Mid(lblPrvek.Text, Len(lblPrvek.Text) - lenjk + 2, lenjk - 3)
             ' picPozor3 means the chosen device is above the general one, picPozor4 that it is
             ' below the load current. picPozor5 means Zs max for the chosen time is below the
             ' computed Zs, picPozor6 that the set Ir is below the load current.
-            If CSng(jkscr) > jkin Then picPozor3.Visible = True Else picPozor3.Visible = False
-            If CSng(jkscr) < CSng(lblI.Text) Then picPozor4.Visible = True Else picPozor4.Visible = False
+            If CSng(prvekIn) > jkin Then picPozor3.Visible = True Else picPozor3.Visible = False
+            If CSng(prvekIn) < CSng(lblI.Text) Then picPozor4.Visible = True Else picPozor4.Visible = False
             If CSng(lblZs1.Text) < CSng(lblZs.Text) Then picPozor5.Visible = True Else picPozor5.Visible = False
             ' picPozor6 is re-evaluated only for trim devices; otherwise it keeps the state Krok7
             ' gave it.
             If Len(lblIr.Text) > 6 And lblIr.Visible = True Then
                 ' Strips "Ir = " and " A", so "Ir = 63 A" yields "63".
-                Dim tmp1 As String = Mid(lblIr.Text, 6, Len(lblIr.Text) - 7)
-                If CSng(tmp1) < CSng(lblI.Text) Then picPozor6.Visible = True Else picPozor6.Visible = False
+                Dim ir As String = Mid(lblIr.Text, 6, Len(lblIr.Text) - 7)
+                If CSng(ir) < CSng(lblI.Text) Then picPozor6.Visible = True Else picPozor6.Visible = False
             End If
             If picPozor3.Visible = True Then Exit Sub
             If picPozor4.Visible = True Then Exit Sub
