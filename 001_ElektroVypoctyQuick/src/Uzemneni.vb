@@ -129,7 +129,7 @@ Public Class Uzemneni
     End Sub
 
     ''' <summary>
-    ''' pocet takes the soil resistivity from txtPuda2 and socinitelPO is the strip count. The
+    ''' puda takes the soil resistivity from txtPuda2 and pocet is the strip count. The
     ''' result is (rho / (pi L)) * ln(2L / 0.015) / n / k. Example: rho 100 and L 10 give 22.9 for
     ''' one strip, and 6.9 for four strips with k 0.836.
     ''' </summary>
@@ -138,8 +138,8 @@ Public Class Uzemneni
         Try
             lblVysledek3.Text = ""
 
-            Dim delka, socinitelKO, vysledek, socinitelPO As Single
-            Dim pocet As Integer
+            Dim delka, socinitelKO, vysledek, pocet As Single
+            Dim puda As Integer
 
             If Not IsNumeric(txtPuda2.Text) Then Exit Sub
             If Not IsNumeric(txtDelka.Text) Then Exit Sub
@@ -148,12 +148,12 @@ Public Class Uzemneni
             'zajištění maximálně čtyř paprsků
             If CSng(cmbPocetPaprsku.Text) > 4 Then cmbPocetPaprsku.Text = 4
 
-            pocet = CInt(txtPuda2.Text)
+            puda = CInt(txtPuda2.Text)
             delka = CSng(txtDelka.Text)
-            socinitelPO = CSng(cmbPocetPaprsku.Text)
+            pocet = CSng(cmbPocetPaprsku.Text)
             socinitelKO = 1
 
-            Select Case socinitelPO
+            Select Case pocet
                 Case "1"
                     socinitelKO = 1.0
                 Case "2"
@@ -169,7 +169,7 @@ Public Class Uzemneni
                     socinitelKO = 0.836
             End Select
 
-            vysledek = ((pocet / (3.1416 * delka)) * Math.Log((2 * delka) / 0.015)) / socinitelPO * (1 / socinitelKO)
+            vysledek = ((puda / (3.1416 * delka)) * Math.Log((2 * delka) / 0.015)) / pocet * (1 / socinitelKO)
             lblVysledek3.Text = Format(vysledek, "0.0")
 
         Catch
@@ -194,7 +194,7 @@ Public Class Uzemneni
     End Sub
 
     ''' <summary>
-    ''' pocet holds the soil resistivity and odpor the rod count, which CInt rounds to a whole
+    ''' puda holds the soil resistivity and pocet the rod count, which CInt rounds to a whole
     ''' number. The result is (rho / (2 pi L)) * ln(4L / 0.02) / n. Example: rho 100 and one rod of
     ''' 2 m give 47.7.
     ''' </summary>
@@ -203,17 +203,17 @@ Public Class Uzemneni
             lblVysledekTyce.Text = ""
 
             Dim delka, vysledek As Single
-            Dim odpor, pocet As Integer
+            Dim pocet, puda As Integer
 
             If Not IsNumeric(txtPuda3.Text) Then Exit Sub
             If Not IsNumeric(txtDelka3.Text) Then Exit Sub
             If Not IsNumeric(txtPocet3.Text) Then Exit Sub
 
-            pocet = CInt(txtPuda3.Text)
+            puda = CInt(txtPuda3.Text)
             delka = CSng(txtDelka3.Text)
-            odpor = CInt(txtPocet3.Text)
+            pocet = CInt(txtPocet3.Text)
 
-            vysledek = ((pocet / (2 * 3.1416 * delka)) * Math.Log((4 * delka) / 0.02)) / odpor
+            vysledek = ((puda / (2 * 3.1416 * delka)) * Math.Log((4 * delka) / 0.02)) / pocet
             lblVysledekTyce.Text = Format(vysledek, "0.0")
         Catch
             lblVysledekTyce.Text = ""
@@ -382,13 +382,13 @@ Public Class Uzemneni
 
     ''' <summary>
     ''' All three shapes use (rho / (9.87 D)) * ln(6.283 D / 0.015). For a rectangle or an area,
-    ''' poloma is 2 * sqrt(A / pi), the diameter of a circle with the same area. Example: rho 100
+    ''' prumer is 2 * sqrt(A / pi), the diameter of a circle with the same area. Example: rho 100
     ''' with a 10 and b 10 gives D of about 11.28 and shows 7.6.
     ''' </summary>
     Private Sub vypoctiObvod()
         Try
             lblVysledek4.Text = ""
-            Dim poloma, vysledek As Single
+            Dim vysledek As Single
             Dim plocha As Single = 0
             Dim prumer As Single
             Dim puda As Integer
@@ -410,16 +410,16 @@ Public Class Uzemneni
                 If Not IsNumeric(txtB4.Text) Then Exit Sub
 
                 plocha = CSng(txtA4.Text) * CSng(txtB4.Text)
-                poloma = 2 * Math.Sqrt((plocha / 3.1416))
-                vysledek = (puda / (9.87 * poloma)) * (Math.Log((6.283 * poloma) / 0.015))
+                prumer = 2 * Math.Sqrt((plocha / 3.1416))
+                vysledek = (puda / (9.87 * prumer)) * (Math.Log((6.283 * prumer) / 0.015))
                 lblVysledek4.Text = Format(vysledek, "0.0")
             End If
             If RBplocha4.Checked Then
                 If Not IsNumeric(txtPlocha4.Text) Then Exit Sub
 
                 plocha = CSng(txtPlocha4.Text)
-                poloma = 2 * Math.Sqrt((plocha / 3.1416))
-                vysledek = (puda / (9.87 * poloma)) * (Math.Log((6.283 * poloma) / 0.015))
+                prumer = 2 * Math.Sqrt((plocha / 3.1416))
+                vysledek = (puda / (9.87 * prumer)) * (Math.Log((6.283 * prumer) / 0.015))
                 lblVysledek4.Text = Format(vysledek, "0.0")
             End If
 
