@@ -190,7 +190,7 @@ Public Class NavrhJimace
     ''' The form opens minimized. Disabling the timer first makes it restore the window only once,
     ''' one second after start.
     ''' </summary>
-    Private Sub TimStart_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimStart.Tick
+    Private Sub TimStart_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimStart.Tick
         TimStart.Enabled = False
         Me.WindowState = FormWindowState.Normal
         Me.Focus()

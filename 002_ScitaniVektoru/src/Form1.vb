@@ -28,7 +28,7 @@ Public Class Form1
         lblUhel.Text = ""
         lblKN.Text = ""
 
-        Dim lblCLEVKN As Single
+        Dim celkemKN As Single
         Dim Text As String
         Dim Uhel As Integer
         Dim XC, YC As Single
@@ -139,17 +139,17 @@ Public Class Form1
             End If
         End If
 
-        lblCLEVKN = Math.Sqrt((XC * XC) + (YC * YC))
+        celkemKN = Math.Sqrt((XC * XC) + (YC * YC))
         ' The size is shown with at most two decimal places.
-        lblKN.Text = Format(lblCLEVKN, "# ##0.##") & " kN"
+        lblKN.Text = Format(celkemKN, "# ##0.##") & " kN"
 
         ' Asin only returns −90° to 90°, so each sign pair of XC and YC picks its own offset. Uhel
         ' is an Integer, so the result is rounded to whole degrees.
-        If YC > 0 And XC > 0 Then Uhel = Math.Asin(YC / lblCLEVKN) * 57.295
-        If YC < 0 And XC > 0 Then Uhel = 360 + Math.Asin(YC / lblCLEVKN) * 57.295
-        If YC > 0 And XC < 0 Then Uhel = 180 - Math.Asin(YC / lblCLEVKN) * 57.295
+        If YC > 0 And XC > 0 Then Uhel = Math.Asin(YC / celkemKN) * 57.295
+        If YC < 0 And XC > 0 Then Uhel = 360 + Math.Asin(YC / celkemKN) * 57.295
+        If YC > 0 And XC < 0 Then Uhel = 180 - Math.Asin(YC / celkemKN) * 57.295
         ' Example: XC = −8.66 and YC = −5 give Asin(−0.5) = −30°, so the angle is 180 + 30 = 210°.
-        If YC < 0 And XC < 0 Then Uhel = 180 - Math.Asin(YC / lblCLEVKN) * 57.295
+        If YC < 0 And XC < 0 Then Uhel = 180 - Math.Asin(YC / celkemKN) * 57.295
 
         ' The strict > and < tests above skip any zero component. These lines cover the axes, and
         ' a zero resultant gets 0°.
