@@ -14,7 +14,7 @@ Partial Public Class frmJK2
         Try
 
             Dim Iz As Integer '[A]
-            Dim h, FI1, FI2 As Single 'parametr pro výpočet IZ - [-]
+            Dim h, FI1 As Single 'parametr pro výpočet IZ - [-]
 
             'mazání proměnných
             lblIz.Text = ""
@@ -479,7 +479,6 @@ Partial Public Class frmJK2
             Dim Iz As Integer '[A]
             Dim h, FI1 As Single 'parametr pro výpočet IZ - [-]
             Dim KE As Single 'koeficient pro vyjádření vlivu tepelné odolnosti prostředí (Ke Ibi-BK1) - [-]
-            Dim CC, C1, C2 As Single 'parametr pro výpočet IZ - [-]
             Dim C, cc_uprava, cc_zem As Single 'parametr pro výpočet IZ - [-]
 
             ' This runs before lblIz is cleared, so non-numeric text here jumps to Catch and the
