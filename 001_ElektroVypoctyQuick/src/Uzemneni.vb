@@ -131,7 +131,7 @@ Public Class Uzemneni
     ''' <summary>
     ''' puda takes the soil resistivity from txtPuda2 and pocet is the strip count. The
     ''' result is (rho / (pi L)) * ln(2L / 0.015) / n / k. Example: rho 100 and L 10 give 22.9 for
-    ''' one strip, and 6.9 for four strips with k 0.836.
+    ''' one strip, and 6.8 for four strips with k 0.836.
     ''' </summary>
     Private Sub vypoctiPaprsek()
 
